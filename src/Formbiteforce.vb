@@ -1,0 +1,53 @@
+Public Class Formbiteforce
+    Private Sub btnrun1_Click(sender As Object, e As EventArgs) Handles btnrun1.Click
+        On Error GoTo error_0
+        Dim force As Double, depth As Double
+        ' Implicit string-to-Double conversion; empty or non-numeric text jumps to error_0,
+        ' leaving the previous result shown.
+        depth = TxtBxg.Text
+        ' The result is linear in depth: 2 mm gives 2330.434 N.
+        force = depth * 1165.217
+        TxtBxre.Text = CStr(force)
+        ' Without this exit, the success path would fall through into the error message.
+        Exit Sub
+error_0:
+        MessageBox.Show("error!!!", "error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+    End Sub
+
+    Private Sub Btnrun2_Click(sender As Object, e As EventArgs) Handles Btnrun2.Click
+        On Error GoTo error_0
+        Dim l As Double, m As Double, force As Double
+        l = TxtBxl.Text
+        m = TxtBxm.Text
+        ' Leverage ratio times muscle force: 0.5 and 1000 N give 500 N.
+        force = l * m
+        TxtBxre2.Text = CStr(force)
+        Exit Sub
+error_0:
+        MessageBox.Show("error!!!", "error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+    End Sub
+
+    Private Sub ToolStripspeed_Click(sender As Object, e As EventArgs) Handles ToolStripspeed.Click
+        Formspeed.Show()
+    End Sub
+
+    Private Sub ToolStripsize_Click(sender As Object, e As EventArgs) Handles ToolStripsize.Click
+        Formsize.Show()
+    End Sub
+
+    Private Sub ToolStripdoubleeye_Click(sender As Object, e As EventArgs) Handles ToolStripdoubleeye.Click
+        Formdoubleeye.Show()
+    End Sub
+
+    Private Sub ToolStripkind_Click(sender As Object, e As EventArgs) Handles ToolStripkind.Click
+        Formkind.Show()
+    End Sub
+
+    Private Sub ToolStripage_Click(sender As Object, e As EventArgs) Handles ToolStripage.Click
+        formage.Show()
+    End Sub
+
+    Private Sub ToolStriphelp_Click(sender As Object, e As EventArgs) Handles ToolStriphelp.Click
+        MessageBox.Show("기존의 'dino!'와 'dino! 2'에 있던 계산 기능뿐만 아니라 제가 만들었던 공룡에 관련된 거의 모든 프로그램의 기능을 가지고 있는 프로그램입니다. 2017년 8월까지 영어, 일본어, 독일어 를 지원하겠고 타 언어는 나중에 제가 시간 될 때 잘 해 보겠습니다.", "information", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+End Class
