@@ -14,13 +14,13 @@ Public Class Formspeed
             TextBoxwalk.Text = "보행"
         End If
         If dh > 2.9 Then
-            u = (((d / 1.8 * h) ^ 2.56) * 10 * h) ^ 0.5
+            u = (((d / (1.8 * h)) ^ 2.56) * 10 * h) ^ 0.5
             TextBoxwalk.Text = "주행"
         End If
         ' The middle band is 2 ≤ dh ≤ 2.9. Its speed is the mean of the walk and run formulas.
         If dh <= 2.9 Then
             If dh >= 2 Then
-                u = (0.79 * d ^ (1.67) * h ^ (-1.17) + ((d / 1.8 * h) ^ 2.56 * 10 * h) ^ 0.5) / 2
+                u = (0.79 * d ^ (1.67) * h ^ (-1.17) + ((d / (1.8 * h)) ^ 2.56 * 10 * h) ^ 0.5) / 2
                 TextBoxwalk.Text = "속보"
             End If
         End If

@@ -51,14 +51,14 @@ Public Class formage
                 RichTextBoxre1.Text = "원시 용각류, 수각류"
             End If
             ' These checks are not exclusive; each later match overwrites the text, so below
-            ' 6500000 the final text is "새".
+            ' 65500000 the final text is "새".
             If y < 199600000 Then
                 RichTextBoxre1.Text = "용각류,수각류,검룡류,스켈리도사우루스류,조각류"
             End If
-            If y < 6500000 Then
+            If y < 145500000 Then
                 RichTextBoxre1.Text = "용각류,수각류,갑룡류,석두룡류,조각류"
             End If
-            If y < 6500000 Then
+            If y < 65500000 Then
                 RichTextBoxre1.Text = "새"
             End If
 
