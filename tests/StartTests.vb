@@ -18,7 +18,7 @@ Public Class StartTests
     <Fact>
     Sub EveryMenuItemOpensTheWindowItNames()
         Dim windows = Ui.Windows()
-        For Each window In New Form() {MyProject.Forms.Form1}.Concat(windows.Values.Select(Function(w) w()))
+        For Each window In AllWindows()
             window.Show()
             For Each item In MenuItems(window)
                 Dim target = windows(item.Name)()
@@ -31,7 +31,7 @@ Public Class StartTests
 
     <Fact>
     Sub EveryHelpButtonShowsTheInformationBox()
-        For Each window In New Form() {MyProject.Forms.Form1}.Concat(Ui.Windows().Values.Select(Function(w) w()))
+        For Each window In AllWindows()
             window.Show()
             Dim help = window.Controls.OfType(Of ToolStrip)().Single().Items("ToolStriphelp")
             Assert.StartsWith("information|기존의 'dino!'와 'dino! 2'", Message(AddressOf help.PerformClick))

@@ -14,6 +14,11 @@ Module Ui
             {"ToolStripage", Function() MyProject.Forms.formage}}
     End Function
 
+    ' The start window and every window its menus open.
+    Function AllWindows() As IEnumerable(Of Form)
+        Return New Form() {MyProject.Forms.Form1}.Concat(Windows().Values.Select(Function(w) w()))
+    End Function
+
     Function MenuItems(window As Form) As IEnumerable(Of ToolStripItem)
         Dim strip = window.Controls.OfType(Of ToolStrip)().Single()
         Return strip.Items.OfType(Of ToolStripSplitButton)().SelectMany(Function(m) m.DropDownItems.Cast(Of ToolStripItem)())
