@@ -47,7 +47,7 @@ Public Class formage
         ' the error.
         If y > 251000000 Then
         Else
-            If y > 199600000 Then
+            If y >= 199600000 Then
                 RichTextBoxre1.Text = "원시 용각류, 수각류"
             End If
             ' These checks are not exclusive; each later match overwrites the text, so below
