@@ -7,7 +7,7 @@ Public Class StartTests
                                    timer.Stop()
                                    Dim main = MyProject.Application.ApplicationContext.MainForm
                                    seen = main.GetType().Name & "|" & main.Text & "|" &
-                                       String.Join(",", main.Controls.OfType(Of ToolStrip)().Single().Items.Cast(Of ToolStripItem)().Select(Function(i) i.Text))
+                                       String.Join(",", Strip(main).Items.Cast(Of ToolStripItem)().Select(Function(i) i.Text))
                                    main.Close()
                                End Sub
         timer.Start()
@@ -33,7 +33,7 @@ Public Class StartTests
     Sub EveryHelpButtonShowsTheInformationBox()
         For Each window In AllWindows()
             window.Show()
-            Dim help = window.Controls.OfType(Of ToolStrip)().Single().Items("ToolStriphelp")
+            Dim help = Strip(window).Items("ToolStriphelp")
             Assert.StartsWith("information|기존의 'dino!'와 'dino! 2'", Message(AddressOf help.PerformClick))
         Next
     End Sub

@@ -19,9 +19,13 @@ Module Ui
         Return New Form() {MyProject.Forms.Form1}.Concat(Windows().Values.Select(Function(w) w()))
     End Function
 
+    ' The menu bar that every window has.
+    Function Strip(window As Form) As ToolStrip
+        Return window.Controls.OfType(Of ToolStrip)().Single()
+    End Function
+
     Function MenuItems(window As Form) As IEnumerable(Of ToolStripItem)
-        Dim strip = window.Controls.OfType(Of ToolStrip)().Single()
-        Return strip.Items.OfType(Of ToolStripSplitButton)().SelectMany(Function(m) m.DropDownItems.Cast(Of ToolStripItem)())
+        Return Strip(window).Items.OfType(Of ToolStripSplitButton)().SelectMany(Function(m) m.DropDownItems.Cast(Of ToolStripItem)())
     End Function
 
     ' Shows the start window and clicks its menu item.
