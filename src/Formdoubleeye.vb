@@ -1,8 +1,8 @@
 Public Class Formdoubleeye
     Private Sub Btnrun_Click(sender As Object, e As EventArgs) Handles Btnrun.Click
-        ' An empty or non-numeric box fails the conversion to Double and jumps to L0, which shows
-        ' the error box.
-        On Error GoTo L0
+        ' An empty or non-numeric box fails the conversion to Double and jumps to error_0, which
+        ' shows the error box.
+        On Error GoTo error_0
         Dim a, b, c, re As Double
         a = TxtBxa.Text
         b = TxtBxb.Text
@@ -12,7 +12,7 @@ Public Class Formdoubleeye
         re = (a - c) / b * 90.0
         TxtBxre.Text = re
         Exit Sub
-L0:
+error_0:
         MessageBox.Show("error!!!", "error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
     End Sub
